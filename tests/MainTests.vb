@@ -63,6 +63,12 @@ Public Class MainTests
         Return sjis.GetString(File.ReadAllBytes(Path.Combine(Application.StartupPath, name)))
     End Function
 
+    Private Sub AssertSlotEmpty(slot As String)
+        For Each label As String In {"DSP_fName", "DSP_md5_", "DSP_sha1_", "DSP_sha256_", "DSP_sha512_"}
+            Assert.Equal("", Find(label & slot).Text)
+        Next
+    End Sub
+
     <Fact>
     Sub StartsWithNoVerdict()
         Assert.Equal("hash check　ver1.0", form.Text)
@@ -139,9 +145,7 @@ Public Class MainTests
         CType(Find("Tab"), TabControl).SelectedIndex = 0
 
         Click("clear_btn1")
-        For Each name As String In {"DSP_fName1", "DSP_md5_1", "DSP_sha1_1", "DSP_sha256_1", "DSP_sha512_1"}
-            Assert.Equal("", Find(name).Text)
-        Next
+        AssertSlotEmpty("1")
         Assert.Equal(Md5Abc, Find("DSP_md5_2").Text)
         Assert.Equal("なし", Find("DSP").Text)
 
@@ -149,9 +153,7 @@ Public Class MainTests
         Assert.Equal("同一ファイルです", Find("DSP").Text)
         CType(Find("Tab"), TabControl).SelectedIndex = 1
         Click("clear_btn2")
-        For Each name As String In {"DSP_fName2", "DSP_md5_2", "DSP_sha1_2", "DSP_sha256_2", "DSP_sha512_2"}
-            Assert.Equal("", Find(name).Text)
-        Next
+        AssertSlotEmpty("2")
         Assert.Equal(Md5Abc, Find("DSP_md5_1").Text)
         Assert.Equal("なし", Find("DSP").Text)
 
