@@ -253,9 +253,12 @@ Public Class Main
 
         tabIdx = Tab.SelectedIndex
 
-        ' Only the first dropped path is hashed; the list box keeps all of them. The selected tab
-        ' decides which slot it fills: tab 0 is file 1, tab 1 is file 2.
+        ' Only the first dropped path is hashed, and not at all if it is a folder; the list box keeps
+        ' all of them. The selected tab decides which slot it fills: tab 0 is file 1, tab 1 is file 2.
         fName = ListBox1.Items(0)
+        If Directory.Exists(fName) Then
+            Exit Sub
+        End If
 
         Select Case tabIdx
             Case 0

@@ -103,6 +103,10 @@ Public Class MainTests
         Assert.Contains("ファイル－１" & nl & "FilePath : " & first & nl & "FileName : first.txt" & nl & "md5      : " & Md5Abc, text)
         Assert.Contains("sha512   : " & Sha512Abc, text)
         Assert.EndsWith("比較結果 : なし" & nl, text)
+
+        DropOnTab(1, dir)
+        AssertSlotEmpty("2")
+        Assert.Equal("なし", Find("DSP").Text)
     End Sub
 
     <Fact>
