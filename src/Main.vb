@@ -22,9 +22,9 @@ Public Class Main
         Dim md5Csp As MD5CryptoServiceProvider
         Dim hashValue As Byte()
 
-        ' FileShare.Read lets other readers keep the file open while it is hashed; the stream is
-        ' closed only after ComputeHash returns.
-        fs = New FileStream(fName, FileMode.Open, FileAccess.Read, FileShare.Read)
+        ' FileShare.ReadWrite lets other processes keep the file open, even for writing, while it is
+        ' hashed; the stream is closed only after ComputeHash returns.
+        fs = New FileStream(fName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         md5Csp = New MD5CryptoServiceProvider()
         hashValue = md5Csp.ComputeHash(fs)
         md5Csp.Clear()
@@ -48,7 +48,7 @@ Public Class Main
         Dim sha1Csp As SHA1CryptoServiceProvider
         Dim hashValue As Byte()
 
-        fs = New FileStream(fName, FileMode.Open, FileAccess.Read, FileShare.Read)
+        fs = New FileStream(fName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         sha1Csp = New SHA1CryptoServiceProvider()
         hashValue = sha1Csp.ComputeHash(fs)
         sha1Csp.Clear()
@@ -70,7 +70,7 @@ Public Class Main
         Dim sha256Csp As SHA256CryptoServiceProvider
         Dim hashValue As Byte()
 
-        fs = New FileStream(fName, FileMode.Open, FileAccess.Read, FileShare.Read)
+        fs = New FileStream(fName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         sha256Csp = New SHA256CryptoServiceProvider()
         hashValue = sha256Csp.ComputeHash(fs)
         sha256Csp.Clear()
@@ -92,7 +92,7 @@ Public Class Main
         Dim sha512Csp As SHA512CryptoServiceProvider
         Dim hashValue As Byte()
 
-        fs = New FileStream(fName, FileMode.Open, FileAccess.Read, FileShare.Read)
+        fs = New FileStream(fName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         sha512Csp = New SHA512CryptoServiceProvider()
         hashValue = sha512Csp.ComputeHash(fs)
         sha512Csp.Clear()
