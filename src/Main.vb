@@ -137,14 +137,14 @@ Public Class Main
 
 
         '保存結果に書き込むメッセージセット
-        If judge_flg = 4 Then
+        If judge_flg = 4 And Not (fileName1 = String.Empty) Then
             judge_msg = "同一ファイルです"
         Else
             ' VB string "=" treats Nothing as equal to String.Empty, so a slot never picked counts
-            ' as empty. When exactly one slot is empty the result is "なし".
+            ' as empty. When either slot is empty the result is "なし".
             If Not (fileName1 = String.Empty) And fileName2 = String.Empty Then
                 judge_msg = "なし"
-            ElseIf (fileName1 = String.Empty) And Not (fileName2 = String.Empty) Then
+            ElseIf (fileName1 = String.Empty) Then
                 judge_msg = "なし"
             Else
                 judge_msg = "違うファイルです"
