@@ -129,11 +129,14 @@ Public Class MainTests
         Dim two As String = MakeFile("two.txt", "abc")
         DropOnTab(0, one)
         DropOnTab(1, two)
-        Dim before As String() = Directory.GetFiles(Application.StartupPath, "result2*.txt")
+        ' Names go down to the second, so an earlier run's report could share this one's name.
+        For Each old As String In Directory.GetFiles(Application.StartupPath, "result2*.txt")
+            File.Delete(old)
+        Next
 
         Click("saveBtn")
 
-        Dim saved As String() = Directory.GetFiles(Application.StartupPath, "result2*.txt").Except(before).ToArray()
+        Dim saved As String() = Directory.GetFiles(Application.StartupPath, "result2*.txt")
         Assert.Single(saved)
         Assert.Matches("^result\d{8}_\d{6}\.txt$", Path.GetFileName(saved(0)))
         Dim text As String = Report(Path.GetFileName(saved(0)))
